@@ -82,7 +82,7 @@ Public Class Bildschirmausgabe
         ' Uses the shared VariablenGlobal.i as the counter, which leaves it at Zeilenanzahl + 1.
         ' Entries start at 1, and each one gets CRLF so the multiline box shows one per line.
         For VariablenGlobal.i = 1 To VariablenGlobal.Zeilenanzahl
-            TextBox1.Text = TextBox1.Text + VariablenGlobal.ausgabe(VariablenGlobal.i) + vbCrLf
+            TextBox1.AppendText(VariablenGlobal.ausgabe(VariablenGlobal.i) + vbCrLf)
         Next
         TextBox2.Focus()
 

@@ -74,6 +74,7 @@ Public Class Kontrollmenue
                 Next
             End If
         Next
+        Zeilenanzahl = Zeilenanzahl - 1
 
         Bildschirmausgabe.Show()
         Bildschirmausgabe.Show()
@@ -240,7 +241,6 @@ Public Class Kontrollmenue
                 ausgabe(Zeilenanzahl) = "  " & q & "   " & Schulformtext(q, 0)
                 Zeilenanzahl = Zeilenanzahl + 1
                 ausgabe(Zeilenanzahl) = "     " & t & " " & Schulformtext(q, t)
-                Zeilenanzahl = Zeilenanzahl + 1
 
                 For k = 1 To p
                     l = Schulitem(q, t, k)

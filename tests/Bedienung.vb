@@ -67,8 +67,8 @@ Module Bedienung
     ''' <summary>
     ''' Answers as a pupil: each topic in Bewertung gets the rating bewertung(item), by button on
     ''' even positions and by digit key on odd ones, then "weiter zur Auswertung"; each InputBox
-    ''' gets the next of eingaben and OK; a message box is noted in Meldungen and closed with OK;
-    ''' a print dialog is closed with OK.
+    ''' gets the next of eingaben and OK; a message box is noted in Meldungen; each dialog is closed with
+    ''' its OK button.
     ''' </summary>
     Function Schueler(bewertung As Func(Of Integer, Integer), ParamArray eingaben As String()) As Windows.Forms.Timer
         Meldungen.Clear()
@@ -82,7 +82,7 @@ Module Bedienung
                     If f.GetType() Is GetType(Form) Then f.Controls.OfType(Of TextBox).Single().Text = antworten.Dequeue()
                     Dim meldung = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     If meldung IsNot Nothing Then Meldungen.Add(CStr(meldung.GetValue(f)))
-                    f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                    CType(If(f.AcceptButton, f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK")), IButtonControl).PerformClick()
                 ElseIf bogen.Button7.Visible Then
                     bogen.Button7.PerformClick()
                 Else
@@ -95,6 +95,11 @@ Module Bedienung
                     End If
                 End If
             End Sub)
+    End Function
+
+    ''' <summary>The entries of one row of a table such as ZuordnungUB, from column ab on.</summary>
+    Function Spalten(tabelle As Func(Of Integer, Integer, Integer), zeile As Integer, ab As Integer, anzahl As Integer) As IEnumerable(Of Integer)
+        Return Enumerable.Range(ab, anzahl).Select(Function(spalte) tabelle(zeile, spalte))
     End Function
 
     ''' <summary>The lines that Bildschirmausgabe shows; the window is then left through "Zurück zum Menue".</summary>
@@ -120,6 +125,28 @@ Module Bedienung
             Select(Function(z) System.Text.RegularExpressions.Regex.Replace(z, "\s+", " ").Trim()).Where(Function(z) z <> "").ToArray()
     End Function
 
+    ''' <summary>
+    ''' Checks that each printed page holds a run of the shown lines, the first page from the first
+    ''' line on and each further page from after the run before it, and returns how many lines were
+    ''' printed. Mono draws a printout's units as points, 1.4 times too large, so the ends of long
+    ''' lines and the last lines of a full page run past the paper's edges.
+    ''' </summary>
+    Function GedrucktBisZumRand(gezeigt As String, seiten As IEnumerable(Of String)) As Integer
+        Dim soll = Zeilen(gezeigt)
+        Dim weiter = 0, gedruckt = 0
+        For Each seite In seiten
+            Dim ist = Zeilen(seite)
+            Dim von = If(gedruckt = 0, 0, Enumerable.Range(weiter, soll.Length - weiter).First(Function(z) soll(z).StartsWith(ist(0))))
+            For i = 0 To ist.Length - 1
+                Assert.StartsWith(ist(i), soll(von + i))
+                Assert.InRange(ist(i).Length, Math.Min(soll(von + i).Length, 30), soll(von + i).Length)
+            Next
+            weiter = von + ist.Length
+            gedruckt += ist.Length
+        Next
+        Return gedruckt
+    End Function
+
     ''' <summary>Waits for the PDF printed since vorher was taken and returns the text of its pages.</summary>
     Function GedruckteSeiten(vorher As String()) As String()
         For versuch = 1 To 120
@@ -130,7 +157,10 @@ Module Bedienung
                     .UseShellExecute = False, .RedirectStandardOutput = True})
                 Dim text = leser.StandardOutput.ReadToEnd()
                 leser.WaitForExit()
-                ' pdftotext ends each page with a form feed
+                ' the font's ligatures ﬀ, ﬁ, ﬂ, ﬃ and ﬄ are made letters again; pdftotext ends each page with a form feed
+                For Each ligatur In {"ff", "fi", "fl", "ffi", "ffl"}.Select(Function(buchstaben, i) New With {.Zeichen = ChrW(&HFB00 + i), buchstaben})
+                    text = text.Replace(ligatur.Zeichen, ligatur.buchstaben)
+                Next
                 If leser.ExitCode = 0 AndAlso text.EndsWith(ChrW(12)) Then Return text.Split(ChrW(12)).Reverse().Skip(1).Reverse().ToArray()
             End If
         Next

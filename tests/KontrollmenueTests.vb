@@ -18,10 +18,6 @@ Public Class KontrollmenueTests
         Return zeilen
     End Function
 
-    Private Shared Function Spalten(tabelle As Func(Of Integer, Integer, Integer), zeile As Integer, ab As Integer, anzahl As Integer) As IEnumerable(Of Integer)
-        Return Enumerable.Range(ab, anzahl).Select(Function(spalte) tabelle(zeile, spalte))
-    End Function
-
     <Fact>
     Sub Alle_Bereiche_zeigt_die_Ueberblicksbereiche_mit_ihren_Detailbereichen()
         Dim erwartet As New List(Of String)

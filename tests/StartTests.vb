@@ -47,14 +47,8 @@ Public Class StartTests
             End Sub)
         Dim seiten = GedruckteSeiten(vorher)
         Assert.Single(seiten)
-        Dim gedruckt = Zeilen(seiten(0))
-        Dim gezeigt = Zeilen(String.Join(vbLf, profil))
-        Assert.Equal(gezeigt.Length, gedruckt.Length)
-        ' Mono draws a printout's units as points, 1.4 times too large, so long bars run past the paper's edge.
-        For i = 0 To gezeigt.Length - 1
-            Assert.StartsWith(gedruckt(i), gezeigt(i))
-        Next
-        Assert.Equal("Allgemeinbildung 2.0 [****", gedruckt(2).Substring(0, 26))
+        Assert.Equal(17, GedrucktBisZumRand(String.Join(vbLf, profil), seiten))
+        Assert.StartsWith("Allgemeinbildung 2.0 [****", Zeilen(seiten(0))(2))
     End Sub
 
 End Class

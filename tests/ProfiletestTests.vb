@@ -27,22 +27,24 @@ Public Class ProfiletestTests
         Return text & Format(punkte / 10, "0.0") & " [" & New String("*"c, 50 - punkte)
     End Function
 
-    ''' <summary>Opens Profiletest, clicks the buttons with these captions one after another, answering
-    ''' as a pupil with bewertung, and returns what Bildschirmausgabe showed after the last of them.</summary>
+    ''' <summary>Clicks the Profiletest buttons with these captions on a UI thread of their own; see Durchklicken.</summary>
     Private Shared Function Klicken(bewertung As Func(Of Integer, Integer), ParamArray knoepfe As String()) As String()
         Dim zeilen As String() = Nothing
-        AufUiThread(
-            Sub()
-                Dim antworten = Schueler(bewertung)
-                For Each knopf In knoepfe
-                    If Formulare.Bildschirmausgabe.Visible Then Angezeigt()
-                    Formulare.Profiletest.Show()
-                    Formulare.Profiletest.Controls.OfType(Of Button).Single(Function(b) b.Text.Trim() = knopf).PerformClick()
-                Next
-                antworten.Stop()
-                If Formulare.Bildschirmausgabe.Visible Then zeilen = Angezeigt()
-            End Sub)
+        AufUiThread(Sub() zeilen = Durchklicken(bewertung, knoepfe))
         Return zeilen
+    End Function
+
+    ''' <summary>Opens Profiletest, clicks the buttons with these captions one after another, answering
+    ''' as a pupil with bewertung, and returns what Bildschirmausgabe showed after the last of them.</summary>
+    Private Shared Function Durchklicken(bewertung As Func(Of Integer, Integer), knoepfe As String()) As String()
+        Dim antworten = Schueler(bewertung)
+        For Each knopf In knoepfe
+            If Formulare.Bildschirmausgabe.Visible Then Angezeigt()
+            Formulare.Profiletest.Show()
+            Formulare.Profiletest.Controls.OfType(Of Button).Single(Function(b) b.Text.Trim() = knopf).PerformClick()
+        Next
+        antworten.Stop()
+        Return If(Formulare.Bildschirmausgabe.Visible, Angezeigt(), Nothing)
     End Function
 
     <Fact>
@@ -59,7 +61,7 @@ Public Class ProfiletestTests
                         CType(f, Bewertung).Button6.PerformClick()
                         zurueckAuf = item : danach = itw(item) : anzeige = CType(f, Bewertung).Label3.Text
                     End Sub)
-                zeilen = Klicken(AddressOf Bewertet, "Überblickstest (Schule)")
+                zeilen = Durchklicken(AddressOf Bewertet, {"Überblickstest (Schule)"})
                 zurueck.Stop()
             End Sub)
         Assert.Equal(0, danach)

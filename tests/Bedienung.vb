@@ -52,10 +52,13 @@ Module Bedienung
         AddHandler uhr.Tick,
             Sub()
                 uhr.Stop()
-                For Each f In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.Modal AndAlso f.Visible Then antwort(f)
-                Next
-                uhr.Start()
+                Try
+                    For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                        If f.Modal AndAlso f.Visible Then antwort(f)
+                    Next
+                Finally
+                    uhr.Start()
+                End Try
             End Sub
         uhr.Start()
         Return uhr
@@ -75,11 +78,14 @@ Module Bedienung
             Sub(f)
                 Dim bogen = TryCast(f, Bewertung)
                 If bogen Is Nothing Then
+                    ' a dialog whose buttons are not made yet is answered at a later tick
+                    Dim ok = If(f.AcceptButton, f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK"))
+                    If ok Is Nothing Then Return
                     ' Mono's InputBox is a plain Form with one TextBox; its message box keeps the text in msgbox_text.
                     If f.GetType() Is GetType(Form) Then f.Controls.OfType(Of TextBox).Single().Text = antworten.Dequeue()
                     Dim meldung = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     If meldung IsNot Nothing Then Meldungen.Add(CStr(meldung.GetValue(f)))
-                    CType(If(f.AcceptButton, f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK")), IButtonControl).PerformClick()
+                    ok.PerformClick()
                 ElseIf bogen.Button7.Visible Then
                     bogen.Button7.PerformClick()
                 Else

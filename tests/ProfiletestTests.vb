@@ -12,9 +12,14 @@ Public Class ProfiletestTests
         Return Spalten(AddressOf ZuordnungSB, bereich, 6, ZuordnungSB(bereich, 3))
     End Function
 
+    ''' <summary>The overview area that asks this topic, or 0 for a topic of no overview area.</summary>
+    Private Shared Function Ueberblicksbereich(item As Integer) As Integer
+        Return Enumerable.Range(1, 12).FirstOrDefault(Function(a) Ueberblicksthemen(a).Contains(item))
+    End Function
+
     ''' <summary>An overview topic gets its area's rating, any other topic its number modulo 5, plus 1.</summary>
     Private Shared Function Bewertet(item As Integer) As Integer
-        Dim bereich = Enumerable.Range(1, 12).FirstOrDefault(Function(a) Ueberblicksthemen(a).Contains(item))
+        Dim bereich = Ueberblicksbereich(item)
         Return If(bereich > 0, Wertung(bereich), item Mod 5 + 1)
     End Function
 
@@ -102,7 +107,7 @@ Public Class ProfiletestTests
         Assert.Empty(Gefragt)
         Dim zeilen = Klicken(AddressOf Bewertet, "Überblickstest (Schule)", "Detailtest (Schule)")
         Dim bereiche = Detailbereiche()
-        Dim offen = bereiche.SelectMany(AddressOf Detailthemen).Where(Function(t) Not Enumerable.Range(1, 12).Any(Function(a) Ueberblicksthemen(a).Contains(t)))
+        Dim offen = bereiche.SelectMany(AddressOf Detailthemen).Where(Function(t) Ueberblicksbereich(t) = 0)
         ' item 189 belongs to Medien-Internet and to Bildnerische Gestaltung, and is asked once
         Assert.Equal(2, offen.Count(Function(t) t = 189))
         Assert.Equal(offen.Distinct().OrderBy(Function(t) t), Gefragt.Skip(134).OrderBy(Function(t) t))

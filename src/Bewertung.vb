@@ -173,6 +173,8 @@ Public Class Bewertung
     ''' made in all ten places.
     ''' </summary>
     Private Sub Bewertung_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+        ' A rating digit is handled here, so it is not typed into TextBox1 as well.
+        If e.KeyChar >= "1" And e.KeyChar <= "5" Then e.Handled = True
 
         If e.KeyChar = "1" Then
 

@@ -224,11 +224,12 @@ Public Class Kontrollmenue
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
-        ' Val returns 0 for input that is not a number, and the range check below rejects 0.
+        ' Val returns 0 for input that is not a number; the range check below rejects a school
+        ' number of 0 and a branch number outside the table's columns 0 to 200.
         q = Val(InputBox("Schulnummer eingeben! (z.B. '18' ist HTL für Elektronik)"))
         t = Val(InputBox("Ausbildungszweig-Nummer eingeben! (z.B. HTL Elektornik: '5' ist Ausb. Telekommunikation)"))
 
-        If q > 0 And q <= suz Then
+        If q > 0 And q <= suz And t >= 0 And t <= 200 Then
 
             ' ZuordnungSU gives the item count of this branch; 0 means it is not recorded.
             p = ZuordnungSU(q, t)

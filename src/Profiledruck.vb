@@ -12,7 +12,9 @@ Module Profiledruck
         End Try
     End Sub
     Private Sub PrintText(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
-        ev.Graphics.DrawString(Drucktext, New Font("Courier New", 10, FontStyle.Bold), Brushes.Black, 60, 100)
+        Using schrift As New Font("Courier New", 10, FontStyle.Bold)
+            ev.Graphics.DrawString(Drucktext, schrift, Brushes.Black, 60, 100)
+        End Using
         ' Only one page is printed, so text running past the page bottom is cut off.
         ev.HasMorePages = False
     End Sub

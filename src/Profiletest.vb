@@ -112,9 +112,9 @@ Public Class Profiletest
         Loop Until m >= 6
         n = 1
         For i = 1 To ubz
-            ' By now l has already been raised once more after the count reached six, so this
-            ' selection uses that higher level and can take in more than six areas.
-            If ubw(i) <= l Then
+            ' By now l has been raised once more after the count reached six, so the areas below l
+            ' are those at the level where six areas were reached.
+            If ubw(i) < l Then
                 ubn(n) = i : n = n + 1
             End If
         Next
@@ -175,9 +175,9 @@ Public Class Profiletest
         '******************************************************
         If grenze > 1 Then
             ' A duplicate is overwritten by the last entry and the list shrinks, so the order of
-            ' vor is not kept.
+            ' vor is not kept. j runs down, so the entry moved in has already been compared.
             For i = 1 To grenze - 1
-                For j = i + 1 To grenze
+                For j = grenze To i + 1 Step -1
                     If vor(i) = vor(j) Then
                         vor(j) = vor(grenze) : grenze = grenze - 1
                     End If
@@ -323,10 +323,11 @@ Public Class Profiletest
             zurueck = False
             Do
                 ' While the area at r ties with the next one, widen r so tied areas are listed
-                ' together. r stops growing at sbz.
+                ' together. r stops growing at sbg, the last area of the detail test.
                 If sbw(sbn((r))) = sbw(sbn(r + 1)) Then
-                    If r < sbz Then
+                    If r < sbg Then
                         r = r + 1 : zurueck = True
+                    Else : zurueck = False
                     End If
                 Else : zurueck = False
                 End If
@@ -398,7 +399,7 @@ Public Class Profiletest
         '******************************************************
         If grenze > 1 Then
             For i = 1 To grenze - 1
-                For j = i + 1 To grenze
+                For j = grenze To i + 1 Step -1
                     If vor(i) = vor(j) Then
                         vor(j) = vor(grenze) : grenze = grenze - 1
                     End If

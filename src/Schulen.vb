@@ -810,7 +810,7 @@ Module Schulen
         Schulformen(140, 3) = "   Ausb. Handel und kreative Fertigungstechnik"
         ' 141 is the highest school type code assigned, so the first bound (suz) must be at least
         ' this value for the function to run at all.
-        Schulformen(141, 0) = "Höhere Lehranstalt Medientechnik und Medienproduktion"""
+        Schulformen(141, 0) = "Höhere Lehranstalt Medientechnik und Medienproduktion"
         Schulformen(141, 1) = "   Ausb. Animation"
         Schulformen(141, 2) = "   Ausb. Gamedesign"
 

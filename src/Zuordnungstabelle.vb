@@ -529,7 +529,7 @@ Module Zuordnungstabelle
         sbztab(5, 4) = 8
         sbztab(6, 4) = 4
         sbztab(7, 4) = 3
-        sbztab(8, 4) = 2
+        sbztab(8, 4) = 3
         sbztab(9, 4) = 5
         sbztab(10, 4) = 6
         sbztab(11, 4) = 5

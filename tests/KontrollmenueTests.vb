@@ -74,7 +74,8 @@ Public Class KontrollmenueTests
                         erwartet.AddRange(Enumerable.Range(1, Schulenanzahl(l)).Select(Function(i) "    " & Schulformtext(l, i)))
                     Next
                 Next
-                Assert.Equal(1152, erwartet.Count)
+                ' Elektrotechnik lists all three of its school forms, the Polytechnische Schule with its 7 branches too
+                Assert.Equal(1160, erwartet.Count)
             Case "Spezialbereiche + Items"
                 For j = 1 To 35
                     erwartet.Add(j & "   " & Spezialbereichstext(j))
@@ -102,6 +103,9 @@ Public Class KontrollmenueTests
     Sub Schulen_und_Items_meldet_einen_Zweig_den_die_Tabelle_nicht_hat()
         Assert.Null(Liste("Schulen + Items", "3", "1"))
         Assert.Equal({"Schule nicht erfasst!"}, Meldungen)
+        ' a branch number past the table's is passed over, as a school number past it is
+        Assert.Null(Liste("Schulen + Items", "1", "201"))
+        Assert.Empty(Meldungen)
     End Sub
 
 End Class

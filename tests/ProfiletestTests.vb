@@ -81,6 +81,16 @@ Public Class ProfiletestTests
     End Sub
 
     <Fact>
+    Sub Hauptinteressen_reichen_bis_zur_Stufe_an_der_sechs_Bereiche_erreicht_sind()
+        Neustart()
+        ' Büro-Handel scores 3.1, a tenth worse than the sixth best area's 3.0
+        Dim vierer = Ueberblicksthemen(9).First()
+        Klicken(Function(t) If(t = vierer, 4, If(Ueberblicksthemen(9).Contains(t), 3, Bewertet(t))), "Überblickstest (Schule)")
+        Assert.Equal(31, ubw(9))
+        Assert.Equal(Hauptinteressen, ubn.Skip(1).Take(ubg))
+    End Sub
+
+    <Fact>
     Sub Ueberblickstest_Schulvorschlaege_nennt_die_Schulformen_der_Hauptinteressen()
         Neustart()
         Assert.Null(Klicken(AddressOf Bewertet, "Überblickstest - Schulvorschläge"))

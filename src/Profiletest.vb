@@ -324,7 +324,7 @@ Public Class Profiletest
             Do
                 ' While the area at r ties with the next one, widen r so tied areas are listed
                 ' together. r stops growing at sbg, the last area of the detail test.
-                If sbw(sbn((r))) = sbw(sbn(r + 1)) Then
+                If sbw(sbn(r)) = sbw(sbn(r + 1)) Then
                     If r < sbg Then
                         r = r + 1 : zurueck = True
                     Else : zurueck = False

@@ -13,7 +13,7 @@ Module Profiledruck
     End Sub
     Private Sub PrintText(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
         Using schrift As New Font("Courier New", 10, FontStyle.Bold)
-            ev.Graphics.DrawString(Drucktext, schrift, Brushes.Black, 60, 100)
+            ev.Graphics.DrawString(drucktext, schrift, Brushes.Black, 60, 100)
         End Using
         ' Only one page is printed, so text running past the page bottom is cut off.
         ev.HasMorePages = False
